@@ -1,0 +1,24 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub Start_makes_Form1_the_main_window_and_the_dialogs_open()
+        Dim app As New My.MyApplication()
+        Dim main As Form = Nothing
+        Dim closeMain As EventHandler = Sub()
+                                            If main Is Nothing AndAlso Application.OpenForms.Count > 0 Then
+                                                main = Application.OpenForms(0)
+                                                main.Close()
+                                            End If
+                                        End Sub
+        AddHandler Application.Idle, closeMain
+        app.Run(New String() {})
+        RemoveHandler Application.Idle, closeMain
+        Assert.IsType(Of Form1)(main)
+        Console.WriteLine("thread " & Threading.Thread.CurrentThread.ManagedThreadId)
+        For Each dialog As Form In {New Settings(), New history(), New help_guide()}
+            dialog.Show()
+            Assert.NotNull(dialog.Icon)
+            dialog.Close()
+        Next
+    End Sub
+End Class
