@@ -2,6 +2,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Start_makes_Form1_the_main_window_and_the_dialogs_open()
+        Forget()
         Dim app As New My.MyApplication()
         Dim main As Form = Nothing
         Dim closeMain As EventHandler = Sub()
@@ -14,7 +15,6 @@ Public Class StartTests
         app.Run(New String() {})
         RemoveHandler Application.Idle, closeMain
         Assert.IsType(Of Form1)(main)
-        Console.WriteLine("thread " & Threading.Thread.CurrentThread.ManagedThreadId)
         For Each dialog As Form In {New Settings(), New history(), New help_guide()}
             dialog.Show()
             Assert.NotNull(dialog.Icon)

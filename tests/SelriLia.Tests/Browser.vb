@@ -1,0 +1,44 @@
+' The windows of one thread belong together, so every test runs in one collection, one at a time.
+<Assembly: CollectionBehavior(CollectionBehavior.CollectionPerAssembly)>
+
+''' <summary>
+''' Starts the main window as the program does, through its default instance, with the settings
+''' kept in a fresh folder of their own.
+''' </summary>
+Friend Module Browser
+    Private ReadOnly settingsFolder As String = NewSettingsFolder()
+
+    Private Function NewSettingsFolder() As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", folder)
+        Return folder
+    End Function
+
+    ''' <summary>Closes every window and forgets every saved setting.</summary>
+    Sub Forget()
+        CloseAll()
+        If IO.Directory.Exists(settingsFolder) Then IO.Directory.Delete(settingsFolder, True)
+        My.Settings.Reload()
+    End Sub
+
+    ''' <summary>Closes every window, rereads the saved settings and shows Form1 anew.</summary>
+    Function Restart() As Form1
+        CloseAll()
+        My.Settings.Reload()
+        My.MyProject.Forms.Form1.Show()
+        Return My.MyProject.Forms.Form1
+    End Function
+
+    ''' <summary>Shows a dialog as a window of its own, so that a test can click in it.</summary>
+    Function Open(Of T As {Form, New})() As T
+        Dim dialog As New T
+        dialog.Show()
+        Return dialog
+    End Function
+
+    Private Sub CloseAll()
+        For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            window.Close()
+        Next
+    End Sub
+End Module
