@@ -15,10 +15,7 @@ Public Class Form1
     Friend Sub Browse(address As String)
         If address = "" Then Return
         main_webbrowser.Navigate(address)
-        ' Assigned back so that the collection counts as changed and is saved even while it is
-        ' still the default one.
         My.Settings.history.Add(address)
-        My.Settings.history = My.Settings.history
         My.Settings.Save()
         addressbar.Items.Add(address)
         addressbar.Text = address

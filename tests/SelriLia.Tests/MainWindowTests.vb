@@ -22,6 +22,7 @@ Public Class MainWindowTests
         main.go_btn.PerformClick()
         main = Restart()
         Assert.Contains("http://go.test/", main.addressbar.Items.Cast(Of String)())
+        Assert.Equal("http://start.example/", main.addressbar.Text)
     End Sub
 
     <Fact>
