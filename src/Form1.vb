@@ -6,7 +6,27 @@ Public Class Form1
         Next
         LoadHistory()
         Browse(My.Settings.HomePageURL)
-    End Sub '_____________________________________________________SOCIAL BUTTONS AS SAVED, HISTORY LIST, HOME PAGE
+        CheckForUpdate()
+    End Sub '_____________________________________________________SOCIAL BUTTONS AS SAVED, HISTORY LIST, HOME PAGE, UPDATE
+
+    ''' <summary>
+    ''' The update address holds the newest version number as text. When it names a newer version
+    ''' than this one, the update notice is shown; when it can't be read, the program starts as usual.
+    ''' </summary>
+    Private Sub CheckForUpdate()
+        Try
+            Dim newest As Version = Nothing
+            If Version.TryParse(New Net.WebClient().DownloadString(My.Settings.UpdateURL), newest) AndAlso newest > My.Application.Info.Version Then
+                updatenotifier.Show(Me)
+            End If
+        Catch ex As Net.WebException
+        End Try
+    End Sub
+
+    Private Sub remind_Tick(sender As Object, e As EventArgs) Handles five_mins.Tick, ten_mins.Tick, fifteen_mins.Tick
+        sender.Stop()
+        updatenotifier.Show(Me)
+    End Sub '_____________________________________________________REMIND ME IN 5, 10 OR 15 MINUTES
 
     ''' <summary>
     ''' Every page the main window opens passes here, so it is kept in the saved history and in the

@@ -89,6 +89,18 @@ Namespace My
                 Me("history") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://downloads.example/browser/latest/version")> _
+        Public Property UpdateURL() As String
+            Get
+                Return CType(Me("UpdateURL"), String)
+            End Get
+            Set(value As String)
+                Me("UpdateURL") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

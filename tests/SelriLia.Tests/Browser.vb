@@ -8,6 +8,9 @@
 Friend Module Browser
     Private ReadOnly settingsFolder As String = NewSettingsFolder()
 
+    ''' <summary>The file that the update check reads; it is not there until a test writes it.</summary>
+    ReadOnly Property UpdateFile As String = IO.Path.Combine(settingsFolder, "version")
+
     Private Function NewSettingsFolder() As String
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", folder)
@@ -19,6 +22,8 @@ Friend Module Browser
         CloseAll()
         If IO.Directory.Exists(settingsFolder) Then IO.Directory.Delete(settingsFolder, True)
         My.Settings.Reload()
+        My.Settings.UpdateURL = New Uri(UpdateFile).AbsoluteUri
+        My.Settings.Save()
     End Sub
 
     ''' <summary>Closes every window, rereads the saved settings and shows Form1 anew.</summary>
@@ -35,6 +40,14 @@ Friend Module Browser
         dialog.Show()
         Return dialog
     End Function
+
+    ''' <summary>Lets the windows work until the timer has fired and stopped itself.</summary>
+    Sub WaitFor(timer As Timer)
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        While timer.Enabled AndAlso waited.ElapsedMilliseconds < 5000
+            Application.DoEvents()
+        End While
+    End Sub
 
     Private Sub CloseAll()
         For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()

@@ -84,10 +84,7 @@ Public Class MainWindowTests
         Assert.Equal({"http://start.example/", "http://second.test/"}, dialog.historylist.Items.Cast(Of String)())
         dialog.DeleteHistoryToolStripMenuItem1.PerformClick()
         Assert.Empty(Open(Of history)().historylist.Items)
-        Dim waited As Stopwatch = Stopwatch.StartNew()
-        While main.history_refresh_timer.Enabled AndAlso waited.ElapsedMilliseconds < 5000
-            Application.DoEvents()
-        End While
+        WaitFor(main.history_refresh_timer)
         Assert.Empty(main.addressbar.Items)
         My.Settings.Reload()
         Assert.Empty(My.Settings.history)
