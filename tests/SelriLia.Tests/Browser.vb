@@ -14,6 +14,9 @@ Friend Module Browser
     Private Function NewSettingsFolder() As String
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", folder)
+        ' The Settings dialog's clear buttons find the RunDll32 stand-in on PATH.
+        Dim stub As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/RunDll32/bin"))
+        Environment.SetEnvironmentVariable("PATH", stub & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Return folder
     End Function
 
