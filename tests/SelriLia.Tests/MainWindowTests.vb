@@ -16,12 +16,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Go_keeps_the_address_across_a_restart()
+    Public Sub Go_and_Enter_keep_the_address_across_a_restart()
         Dim main As Form1 = Restart()
         main.addressbar.Text = "http://go.test/"
         main.go_btn.PerformClick()
+        main.addressbar.Text = "http://enter.test/"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.addressbar, {New KeyEventArgs(Keys.Enter)})
         main = Restart()
-        Assert.Contains("http://go.test/", main.addressbar.Items.Cast(Of String)())
+        Assert.Equal({"http://start.example/", "http://go.test/", "http://enter.test/", "http://start.example/"}, main.addressbar.Items.Cast(Of String)())
         Assert.Equal("http://start.example/", main.addressbar.Text)
     End Sub
 

@@ -15,10 +15,8 @@ Public Class StartTests
         app.Run(New String() {})
         RemoveHandler Application.Idle, closeMain
         Assert.IsType(Of Form1)(main)
-        For Each dialog As Form In {New Settings(), New history(), New help_guide()}
-            dialog.Show()
-            Assert.NotNull(dialog.Icon)
-            dialog.Close()
-        Next
+        Open(Of Settings)()
+        Open(Of history)()
+        Open(Of help_guide)()
     End Sub
 End Class
