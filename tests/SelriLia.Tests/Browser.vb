@@ -6,19 +6,17 @@
 ''' kept in a fresh folder of their own.
 ''' </summary>
 Friend Module Browser
-    Private ReadOnly settingsFolder As String = NewSettingsFolder()
+    Private ReadOnly settingsFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
 
     ''' <summary>The file that the update check reads; it is not there until a test writes it.</summary>
     ReadOnly Property UpdateFile As String = IO.Path.Combine(settingsFolder, "version")
 
-    Private Function NewSettingsFolder() As String
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Environment.SetEnvironmentVariable("XDG_DATA_HOME", folder)
+    Sub New()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", settingsFolder)
         ' The Settings dialog's clear buttons find the RunDll32 stand-in on PATH.
         Dim stub As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/RunDll32/bin"))
         Environment.SetEnvironmentVariable("PATH", stub & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
-        Return folder
-    End Function
+    End Sub
 
     ''' <summary>Closes every window and forgets every saved setting.</summary>
     Sub Forget()
@@ -44,10 +42,10 @@ Friend Module Browser
         Return dialog
     End Function
 
-    ''' <summary>Lets the windows work until the timer has fired and stopped itself.</summary>
-    Sub WaitFor(timer As Timer)
+    ''' <summary>Lets the windows work until the condition holds, for ten seconds at most.</summary>
+    Sub WaitUntil(condition As Func(Of Boolean))
         Dim waited As Stopwatch = Stopwatch.StartNew()
-        While timer.Enabled AndAlso waited.ElapsedMilliseconds < 5000
+        While Not condition() AndAlso waited.ElapsedMilliseconds < 10000
             Application.DoEvents()
         End While
     End Sub

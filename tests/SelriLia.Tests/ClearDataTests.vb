@@ -12,15 +12,16 @@ Public Class ClearDataTests
         dialog.clearbrowsinghistory_btn.PerformClick()
     End Sub
 
+    Private Function Calls() As String()
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
+    End Function
+
     ''' <summary>Clicks a clear button and waits for the system tool's call to reach the log.</summary>
     Private Function Clear(button As Button) As String
-        Dim calls As Integer = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
+        Dim before As Integer = Calls().Length
         button.PerformClick()
-        Dim waited As Stopwatch = Stopwatch.StartNew()
-        While Not (IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Length > calls) AndAlso waited.ElapsedMilliseconds < 10000
-            Threading.Thread.Sleep(50)
-        End While
-        Return IO.File.ReadAllLines(log).Last()
+        WaitUntil(Function() Calls().Length > before)
+        Return Calls().Last()
     End Function
 
     Private Function HistoryListed() As Integer

@@ -86,7 +86,7 @@ Public Class MainWindowTests
         Assert.Equal({"http://start.example/", "http://second.test/"}, dialog.historylist.Items.Cast(Of String)())
         dialog.DeleteHistoryToolStripMenuItem1.PerformClick()
         Assert.Empty(Open(Of history)().historylist.Items)
-        WaitFor(main.history_refresh_timer)
+        WaitUntil(Function() Not main.history_refresh_timer.Enabled)
         Assert.Empty(main.addressbar.Items)
         My.Settings.Reload()
         Assert.Empty(My.Settings.history)

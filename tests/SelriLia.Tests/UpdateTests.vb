@@ -34,7 +34,7 @@ Public Class UpdateTests
         Assert.True(main.ten_mins.Enabled)
         Assert.Equal(10 * 60 * 1000, main.ten_mins.Interval)
         main.ten_mins.Interval = 1
-        WaitFor(main.ten_mins)
+        WaitUntil(Function() Not main.ten_mins.Enabled)
         Assert.False(main.ten_mins.Enabled)
         Assert.True(NoticeShown())
     End Sub
