@@ -7,6 +7,9 @@ Public Class updatenotifier
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TimerCombo.SelectedIndexChanged
         ' These strings must match the designer's item text exactly, or no timer starts.
+        Form1.five_mins.Stop()
+        Form1.ten_mins.Stop()
+        Form1.fifteen_mins.Stop()
         If TimerCombo.SelectedItem = "5 minutes" Then
             Form1.five_mins.Start()
         End If

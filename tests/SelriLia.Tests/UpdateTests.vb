@@ -29,8 +29,10 @@ Public Class UpdateTests
     Public Sub Remind_me_in_10_minutes_shows_the_notice_again_when_its_timer_fires()
         Dim main As Form1 = Restart()
         Dim notice As updatenotifier = Open(Of updatenotifier)()
+        notice.TimerCombo.SelectedItem = "5 minutes"
         notice.TimerCombo.SelectedItem = "10 minutes"
         notice.closebtn.PerformClick()
+        Assert.False(main.five_mins.Enabled)
         Assert.True(main.ten_mins.Enabled)
         Assert.Equal(10 * 60 * 1000, main.ten_mins.Interval)
         main.ten_mins.Interval = 1
