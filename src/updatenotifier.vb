@@ -5,7 +5,7 @@ Public Class updatenotifier
         update_browser.Navigate("https://downloads.example/browser/latest/download")
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TimerCombo.SelectedIndexChanged
+    Private Sub TimerCombo_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TimerCombo.SelectedIndexChanged
         ' These strings must match the designer's item text exactly, or no timer starts.
         Form1.five_mins.Stop()
         Form1.ten_mins.Stop()
